@@ -193,8 +193,8 @@ Public Class frmSF
                     pg1.Value = I
                 End If
             Next
-            ' CI holds the checked count minus one; with 5 checked items it stores 4.
-            CI = lstMN.CheckedItems.Count - 1
+            ' CI holds the number of checked items.
+            CI = lstMN.CheckedItems.Count
             pg1.Value = 0
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -216,8 +216,8 @@ Public Class frmSF
                     pg1.Value = I
                 End If
             Next
-            ' BUI holds the checked count minus one, as CI does.
-            BUI = lstMN.CheckedItems.Count - 1
+            ' BUI holds the number of checked items, as CI does.
+            BUI = lstMN.CheckedItems.Count
             pg1.Value = 0
         Catch ex As Exception
             MsgBox(ex.Message)
