@@ -273,10 +273,10 @@ Public Class frmSF
             ' action.
             Select Case e.Button.Text
                 Case "Open"
-                    txtComments.Clear()
                     dlgOpen.Filter = "Text file|*.txt|Rich text file|*.rtf"
                     Dim ret As DialogResult = dlgOpen.ShowDialog
                     If ret = DialogResult.OK Then
+                        txtComments.Clear()
                         ' FilterIndex is 1-based; 1 is the Text file entry, any other choice is
                         ' read as rich text.
                         Select Case dlgOpen.FilterIndex
