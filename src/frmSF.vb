@@ -67,8 +67,7 @@ Public Class frmSF
                     lstMN.SelectedIndex = I
                     pg1.Value = I
                     ' Find returns -1 when the name is absent.
-                    Dim mn1 As Object = txtsf.Find(lstMN.SelectedItem)
-                    If Not mn1 = -1 Then
+                    If Not txtsf.Find(lstMN.SelectedItem) = -1 Then
                         Dim reply As MsgBoxResult = MsgBox("File [" & lstMN.SelectedItem & "] is identified." & ControlChars.CrLf & "Do you want to save it?", MsgBoxStyle.YesNo)
                         If reply = MsgBoxResult.Yes Then
                             Dim di As New IO.FileInfo(dlgOpen.FileName)
